@@ -13,7 +13,7 @@ Public Class AddQuestionForm
     End Sub
     ''' <summary>
     ''' Leaves ids at the sno of the last row read plus one; rows read with sno 1, 2, 5 give 6. On
-    ''' an empty table or an error, ids keeps its previous value, 0 on first use.
+    ''' an empty table it is 1; on an error, ids keeps its previous value.
     ''' </summary>
     Sub LoadQuestionCount()
         Try
@@ -23,7 +23,7 @@ Public Class AddQuestionForm
             cmd = New OdbcCommand("select * from tbl_que", Connection)
             Dim dr As OdbcDataReader
             dr = cmd.ExecuteReader()
-            
+            ids = 1
             While dr.Read
                 ids = dr("sno").ToString
                 ids = ids + 1

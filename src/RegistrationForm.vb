@@ -16,11 +16,11 @@ Public Class RegistrationForm
             For Each info As ManagementObject In search3.Get
                 disk = info("SerialNumber".ToLower)
             Next
-            If disk = "" Then
-                disk = "#4676767861435FGFGFHGSTWHFHVSMNJHKHK"
-            End If
         Catch ex As Exception
         End Try
+        If disk = "" Then
+            disk = "#4676767861435FGFGFHGSTWHFHVSMNJHKHK"
+        End If
         TextBox1.Text = disk
         With TextBox1
             .Text = .Text.Replace("f", "45").Replace("b", "8").Replace("c", "999").Replace("d", "89").Replace("e", "123").Replace("f", "oo").Replace("g", "r").Replace("h", "7").Replace("i", "h").Replace("j", "p").Replace("k", "ujoi").Replace("l", "ygb").Replace("m", "oo").Replace("n", "df").Replace("o", "hhg").Replace("p", "ghj").Replace("q", "tvm").Replace("r", "add").Replace("s", "ttt").Replace("t", "uu").Replace("u", "bnn,mhg").Replace("v", "bmn").Replace("w", ",mn").Replace("x", "cv").Replace("y", ".mm").Replace("z", "cgff")
