@@ -77,3 +77,35 @@ Public Class LoginTests
             End Sub)
     End Sub
 End Class
+
+''' <summary>Job 5: registration by serial.</summary>
+Public Class RegistrationTests
+    Sub New()
+        Db.Reset()
+    End Sub
+
+    <Fact>
+    Sub KeySavesSerialToChosenFile()
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
+        IO.Directory.CreateDirectory(folder)
+        Run(Sub()
+                Environment.CurrentDirectory = folder
+                App.RegistrationForm.Show()
+                App.RegistrationForm.Button2.PerformClick()
+                Pump()
+                Assert.Equal("#4676767861435FGFGFHGSTWHFHVSMNJHKHK", IO.File.ReadAllText(IO.Directory.GetFiles(folder).Single()))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub UnreadableBoardSerialStillLetsNoEmptyKeyRegister()
+        Run(Sub()
+                App.RegistrationForm.Show()
+                App.RegistrationForm.Button1.PerformClick()
+                Pump()
+                Assert.Equal({"Serial Key Not Valid"}, Messages)
+                Assert.NotEqual("", Scalar("select main from tbl_sr where id=1"))
+                Assert.Equal("", Scalar("select enter from tbl_sr where id=1"))
+            End Sub)
+    End Sub
+End Class

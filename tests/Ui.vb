@@ -86,9 +86,16 @@ Module Ui
         End While
     End Sub
 
-    ''' <summary>Clicks a control that has no PerformClick, such as a close icon.</summary>
-    Sub Click(target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    ''' <summary>Logs in with the README's account and presses Demo: the menu shows.</summary>
+    Sub ToMenu()
+        LogIn("admin", "admin")
+        App.MySecurity.Button2.PerformClick()
+        Pump()
+    End Sub
+
+    ''' <summary>Clicks a control that has no PerformClick, such as a close icon or a grid cell.</summary>
+    Sub Click(target As Control, Optional handler As String = "OnClick", Optional args As EventArgs = Nothing)
+        target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(args, EventArgs.Empty)})
         Pump(100)
     End Sub
 End Module
