@@ -31,6 +31,7 @@ Module Ui
         Dim failure As Exception = Nothing
         Dim worker As New Thread(
             Sub()
+                Application.DoEvents() ' gives this thread its message queue before a timer starts
                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler closer.Tick, AddressOf Answer
                 closer.Start()
@@ -40,9 +41,9 @@ Module Ui
                     failure = ex
                 End Try
                 closer.Stop()
-                ' Hidden, not closed: closing the menu or the trial dialog ends the process.
+                ' Disposed, not closed: closing the menu or the trial dialog ends the process.
                 For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    open.Hide()
+                    open.Dispose()
                 Next
             End Sub)
         worker.SetApartmentState(ApartmentState.STA)
