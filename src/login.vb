@@ -8,7 +8,7 @@ Public Class login
         Try
             TestConnection()
             Connection.Open()
-            cmd = New OdbcCommand("select * from tbl_support where id=" & 1 & "", Connection)
+            cmd = New OdbcCommand("select * from tbl_support where id=1", Connection)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             Dim registered As Boolean = dr.Read AndAlso Val(dr.Item("Support_Data").ToString) = 0
             dr.Close()
