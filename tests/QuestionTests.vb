@@ -8,10 +8,15 @@ Public Class QuestionTests
         Return Scalar("select string_agg(concat_ws('|',id,prashn,a,b,c,d,ans,sno), ';' order by id) from tbl_que")
     End Function
 
+    ''' <summary>The question's text box and its four options' text boxes.</summary>
+    Private Function Boxes(form As Global.OBDARA.AddQuestionForm) As TextBox()
+        Return {form.QuestionTextBox, form.OptionATextBox, form.OptionBTextBox, form.OptionCTextBox, form.OptionDTextBox}
+    End Function
+
     Private Sub Fill(form As Global.OBDARA.AddQuestionForm, ParamArray texts As String())
-        Dim boxes = {form.QuestionTextBox, form.OptionATextBox, form.OptionBTextBox, form.OptionCTextBox, form.OptionDTextBox}
+        Dim targets = Boxes(form)
         For i = 0 To 4
-            boxes(i).Text = texts(i)
+            targets(i).Text = texts(i)
         Next
     End Sub
 
@@ -39,7 +44,7 @@ Public Class QuestionTests
                 form.btnnext.PerformClick()
                 Assert.Equal({"Successfully Added"}, Messages)
                 Assert.Equal("1|Capital of France?|Rome|Paris|Oslo|Bern|2|1", Rows())
-                Assert.All({form.QuestionTextBox, form.OptionATextBox, form.OptionBTextBox, form.OptionCTextBox, form.OptionDTextBox}, Sub(box) Assert.Equal("", box.Text))
+                Assert.All(Boxes(form), Sub(box) Assert.Equal("", box.Text))
                 Fill(form, "2+2?", "3", "4", "5", "6")
                 form.OptionDRadio.Checked = True
                 form.btnnext.PerformClick()
@@ -68,7 +73,7 @@ Public Class QuestionTests
                 Assert.True(form.Visible)
                 Assert.Empty(Application.OpenForms.OfType(Of Global.OBDARA.list).Where(Function(f) f.Visible))
                 Assert.Equal(Scalar("select id from tbl_que where sno=2"), form.txtid.Text)
-                Assert.Equal({"Q2", "2A", "2B", "2C", "2D"}, {form.QuestionTextBox, form.OptionATextBox, form.OptionBTextBox, form.OptionCTextBox, form.OptionDTextBox}.Select(Function(box) box.Text))
+                Assert.Equal({"Q2", "2A", "2B", "2C", "2D"}, Boxes(form).Select(Function(box) box.Text))
                 Assert.True(form.OptionBRadio.Checked)
                 Assert.True(form.DeleteButton.Enabled)
                 Assert.Equal("Update", form.btnnext.Text)
