@@ -6,7 +6,8 @@ cd "$(dirname "$0")"
 export DEBIAN_FRONTEND=noninteractive
 apt-get update -q
 apt-get install -y -q mono-devel libmono-system-windows-forms4.0-cil libmono-system-data4.0-cil \
-    libmono-system-management4.0-cil unixodbc odbc-postgresql postgresql xvfb xauth faketime
+    libmono-system-management4.0-cil unixodbc odbc-postgresql postgresql xvfb xauth faketime \
+    fonts-lohit-gujr
 service postgresql start
 as_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -tA "$@"; }
 until as_postgres -c 'select 1' >/dev/null 2>&1; do sleep 1; done

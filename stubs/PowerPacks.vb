@@ -1,5 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks, which is not served for Mono: just what
-' start.Designer.vb uses. The ShapeContainer paints its rectangles on its parent's background.
+' start.Designer.vb uses. The ShapeContainer paints its rectangles on its parent's background
+' and scales them together with itself.
 Namespace Global.Microsoft.VisualBasic.PowerPacks
     Public Enum BackStyle
         Transparent = 0
@@ -45,6 +46,14 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks
             MyBase.OnPaint(e)
             For Each item As Shape In Shapes
                 item.Draw(e.Graphics)
+            Next
+        End Sub
+
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            MyBase.ScaleControl(factor, specified)
+            For Each item As Shape In Shapes
+                item.Location = New Point(CInt(item.Location.X * factor.Width), CInt(item.Location.Y * factor.Height))
+                item.Size = New Size(CInt(item.Size.Width * factor.Width), CInt(item.Size.Height * factor.Height))
             Next
         End Sub
     End Class

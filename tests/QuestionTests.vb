@@ -104,4 +104,25 @@ Public Class QuestionTests
                 Assert.Equal("Save", form.btnnext.Text)
             End Sub)
     End Sub
+
+    <Fact>
+    Sub SaveAfterUpdateTakesNextSnoAndReadingReachesIt()
+        AddQuestions(1, 2, 3)
+        Run(Sub()
+                Dim form = Pick(2)
+                form.QuestionTextBox.Text = "Changed"
+                form.btnnext.PerformClick()
+                Fill(form, "Q4", "4A", "4B", "4C", "4D")
+                form.btnnext.PerformClick()
+                Assert.Equal({"Successfully Updated", "Successfully Added"}, Messages)
+                Assert.Equal("4", Scalar("select sno from tbl_que where prashn='Q4'"))
+                Dim reading = App.ReadingQuizForm
+                reading.Show()
+                reading.TextBox1.Text = "3"
+                Pump()
+                Assert.True(reading.btnnext.Enabled)
+                reading.btnnext.PerformClick()
+                Assert.Equal("4 )Q4", reading.lblque.Text)
+            End Sub)
+    End Sub
 End Class
