@@ -12,8 +12,8 @@ Public Class AddQuestionForm
         mdi.Show()
     End Sub
     ''' <summary>
-    ''' Leaves ids at the sno of the last row read plus one; rows read with sno 1, 2, 5 give 6. On
-    ''' an empty table it is 1; on an error, ids keeps its previous value.
+    ''' Leaves ids at the highest sno read plus one; rows read with sno 1, 5, 2 give 6. On an empty
+    ''' table it is 1; on an error, it closes Connection and throws to Save, which then inserts nothing.
     ''' </summary>
     Sub LoadQuestionCount()
         Try
@@ -25,14 +25,17 @@ Public Class AddQuestionForm
             dr = cmd.ExecuteReader()
             ids = 1
             While dr.Read
-                ids = dr("sno").ToString
-                ids = ids + 1
+                If Val(dr("sno").ToString) >= ids Then
+                    ids = dr("sno").ToString
+                    ids = ids + 1
+                End If
             End While
 
             dr.Close()
             Connection.Close()
         Catch ex As Exception
-
+            Connection.Close()
+            Throw
         End Try
 
     End Sub
@@ -78,7 +81,8 @@ Public Class AddQuestionForm
                     OptionDTextBox.Text = ""
 
                 Catch ex As Exception
-
+                    Connection.Close()
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
 
             ElseIf btnnext.Text = "Update" Then
@@ -104,7 +108,7 @@ Public Class AddQuestionForm
                         cmd.Parameters.Add("ans", OdbcType.Numeric).Value = 4
                     End If
                     ' CInt throws on a blank or non-numeric txtid; the Catch then skips the update
-                    ' and its message.
+                    ' and shows the error instead of its message.
                     cmd.Parameters.Add("id", OdbcType.Int).Value = CInt(txtid.Text)
                     cmd.ExecuteNonQuery()
                     Connection.Close()
@@ -117,7 +121,8 @@ Public Class AddQuestionForm
                     OptionCTextBox.Text = ""
                     OptionDTextBox.Text = ""
                 Catch ex As Exception
-
+                    Connection.Close()
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
 
 
@@ -145,7 +150,8 @@ Public Class AddQuestionForm
             OptionDTextBox.Text = ""
             btnnext.Text = "Save"
         Catch ex As Exception
-
+            Connection.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

@@ -130,9 +130,11 @@ Public Class ReadingQuizForm
             cmd = New OdbcCommand("select * from tbl_que", Connection)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             While dr.Read
-                ' ids ends as the sno of the last row the reader returns, or stays 0 for an empty
-                ' table. The timer compares it with id to disable Next.
-                ids = dr("sno").ToString
+                ' ids ends as the highest sno read, or stays 0 for an empty table. The timer
+                ' compares it with id to disable Next.
+                If Val(dr("sno").ToString) > ids Then
+                    ids = dr("sno").ToString
+                End If
             End While
             dr.Close()
             Connection.Close()

@@ -20,20 +20,23 @@ Public Class roundf
             Dim lastRound As Integer = 0
             TestConnection()
             Connection.Open()
-            ' There is no ORDER BY, so lastRound takes the roundid of whichever row the reader
-            ' returns last.
+            ' The rows come in no set order, so lastRound keeps the highest roundid read.
             cmd = New OdbcCommand("select * from tbl_round where userid=?", Connection)
             cmd.Parameters.Add("userid", OdbcType.NVarChar).Value = mdi.lblid.Text
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             While dr.Read
-                lastRound = dr.Item("roundid").ToString
+                If Val(dr.Item("roundid").ToString) > lastRound Then
+                    lastRound = dr.Item("roundid").ToString
+                End If
             End While
             ' With no earlier rounds, this gives 1. If anything above throws, the error is
-            ' swallowed and TextBox2 stays empty, which the round insert later reads.
+            ' shown and TextBox2 stays empty, which the round insert later reads.
             TextBox2.Text = lastRound + Val(1)
             dr.Close()
             Connection.Close()
         Catch ex As Exception
+            Connection.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -48,6 +51,7 @@ Public Class roundf
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text <> "" Then
             ProgressBar1.Show()
+            ProgressBar1.Value = 0
             Timer1.Enabled = True
         Else
             MsgBox("Enter Round Name", MsgBoxStyle.Information)
@@ -116,7 +120,7 @@ Public Class roundf
                 End If
                 Connection.Close()
             Catch ex As Exception
-
+                Connection.Close()
             End Try
             ' This moves one step per pass, so 50 passes end at 50. The end of the tick sets the
             ' bar to 100.
@@ -176,13 +180,13 @@ Public Class roundf
                     End If
                     Connection.Close()
                 Catch ex As Exception
-
+                    Connection.Close()
                 End Try
                 j += 1
             End While
 
         End If
-        h = 0
+        h = 1
         If TextBox1.Text <> "" Then
             Try
                 TestConnection()
@@ -199,7 +203,9 @@ Public Class roundf
                 ' Closing here does not stop this handler, so the lines after it still run.
                 Me.Close()
             Catch ex As Exception
-
+                Connection.Close()
+                Timer1.Enabled = False
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
         End If

@@ -300,7 +300,7 @@ Public Class start
         Catch ex As Exception
 
         End Try
-        id = id + 1
+        If id < 50 Then id = id + 1
         LoadSavedAnswer()
         Try
             Connection.Open()
@@ -336,6 +336,7 @@ Public Class start
         ' message box is still pumping messages.
         Timer1.Enabled = False
         Dim n As Integer = 1
+        Dim failure As String = ""
         For n = 1 To 50
 
             Try
@@ -381,14 +382,14 @@ Public Class start
                         cmd.ExecuteNonQuery()
                         Connection.Close()
                     Catch ex As Exception
-
+                        failure = ex.Message
                     End Try
                 End If
 
                 dr.Close()
                 Connection.Close()
             Catch ex As Exception
-
+                failure = ex.Message
             End Try
             ' Moves once per question whether or not its insert succeeded. With the default
             ' Maximum of 100, 50 steps reach 50.
@@ -396,7 +397,11 @@ Public Class start
         Next
         Timer2.Enabled = False
         ProgressBar1.Hide()
-        MsgBox("Submit Successfully", MsgBoxStyle.Information)
+        If failure = "" Then
+            MsgBox("Submit Successfully", MsgBoxStyle.Information)
+        Else
+            MsgBox(failure, MsgBoxStyle.Critical)
+        End If
         Me.Close()
         mdi.Show()
     End Sub
@@ -410,6 +415,7 @@ Public Class start
         ProgressBar1.Show()
         Timer1.Enabled = False
         Dim n As Integer = 1
+        Dim failure As String = ""
         For n = 1 To 50
 
             Try
@@ -450,14 +456,14 @@ Public Class start
                         cmd.ExecuteNonQuery()
                         Connection.Close()
                     Catch ex As Exception
-
+                        failure = ex.Message
                     End Try
                 End If
 
                 dr.Close()
                 Connection.Close()
             Catch ex As Exception
-
+                failure = ex.Message
             End Try
             ProgressBar1.Value = ProgressBar1.Value + 1
         Next
@@ -467,7 +473,11 @@ Public Class start
 
         ProgressBar1.Hide()
 
-        MsgBox("Submit Successfully", MsgBoxStyle.Information)
+        If failure = "" Then
+            MsgBox("Submit Successfully", MsgBoxStyle.Information)
+        Else
+            MsgBox(failure, MsgBoxStyle.Critical)
+        End If
         Me.Close()
         mdi.Show()
     End Sub

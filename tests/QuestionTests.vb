@@ -106,6 +106,29 @@ Public Class QuestionTests
     End Sub
 
     <Fact>
+    Sub FailedSaveUpdateOrDeleteShowsTheError()
+        AddQuestions(1, 2)
+        Run(Sub()
+                Dim form = App.AddQuestionForm
+                form.Show()
+                Exec("alter view tbl_que rename to tbl_que_off")
+                Fill(form, "Q3", "3A", "3B", "3C", "3D")
+                form.btnnext.PerformClick()
+                Assert.Equal("Q3", form.QuestionTextBox.Text)
+                Exec("alter view tbl_que_off rename to tbl_que")
+                form = Pick(2)
+                Exec("alter view tbl_que rename to tbl_que_off")
+                form.QuestionTextBox.Text = "Changed"
+                form.btnnext.PerformClick()
+                form.DeleteButton.PerformClick()
+                Exec("alter view tbl_que_off rename to tbl_que")
+                Assert.Equal(3, Messages.Count)
+                Assert.All(Messages, Sub(message) Assert.Contains("tbl_que", message))
+                Assert.Equal("1|Q1|1A|1B|1C|1D|1|1;2|Q2|2A|2B|2C|2D|2|2", Rows())
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub SaveAfterUpdateTakesNextSnoAndReadingReachesIt()
         AddQuestions(1, 2, 3)
         Run(Sub()

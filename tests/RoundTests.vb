@@ -50,6 +50,26 @@ Public Class RoundTests
     End Sub
 
     <Fact>
+    Sub FailedRoundSaveSaysWhyAndStartWorksAgain()
+        Run(Sub()
+                ToMenu()
+                App.mdi.Button3.PerformClick()
+                Dim form = App.roundf
+                Exec("alter table tbl_round rename to tbl_round_off")
+                form.TextBox1.Text = "R1"
+                form.Button1.PerformClick()
+                Pump(5000, Function() Messages.Count > 0)
+                Exec("alter table tbl_round_off rename to tbl_round")
+                Assert.Contains("tbl_round", Messages.Single())
+                Assert.True(form.Visible)
+                form.Button1.PerformClick()
+                Pump(5000, Function() App.start.Visible)
+                Assert.Equal("(1) Round Name : R1", App.start.lbl.Text)
+                Assert.Equal("50|1|50", Scalar("select concat_ws('|',count(distinct sno),min(sno),max(sno)) from tbl_demo"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Sub NextStoresChoiceAndPrevShowsIt()
         Run(Sub()
                 Dim test = StartRound("R1")
@@ -80,6 +100,12 @@ Public Class RoundTests
                 Assert.Equal("59", test.lblminit.Text)
                 Assert.NotEqual("60", test.lblsecond.Text)
                 Assert.NotEqual("0", test.lblsecond1.Text)
+                test.TextBox1.Text = "50"
+                test.Button3.PerformClick()
+                test.OptionC.Checked = True
+                test.Button3.PerformClick()
+                Assert.Equal("0|3", Scalar("select concat_ws('|',skip,given) from tbl_demo where sno=50"))
+                Assert.StartsWith("50 )", test.lblque.Text)
             End Sub)
     End Sub
 
@@ -99,6 +125,19 @@ Public Class RoundTests
                 Assert.False(test.Visible)
                 Assert.Equal("50|1|1|t", Scalar("select concat_ws('|',count(*),min(roundid),min(userid),bool_and(c_date=current_date)) from tbl_submit"))
                 Assert.Matches("^\d+ Minutes & \d+ Seconds$", Scalar("select min(c_time) from tbl_submit"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Sub FailedSubmitSaysWhy()
+        Run(Sub()
+                Dim test = StartRound("R1")
+                Exec("alter table tbl_submit rename to tbl_submit_off")
+                test.Button4.PerformClick()
+                Pump(5000, Function() Messages.Count > 1)
+                Exec("alter table tbl_submit_off rename to tbl_submit")
+                Assert.Equal("Do You Want To Submit", Messages(0))
+                Assert.Contains("tbl_submit", Messages(1))
             End Sub)
     End Sub
 
