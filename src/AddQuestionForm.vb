@@ -13,7 +13,7 @@ Public Class AddQuestionForm
     End Sub
     ''' <summary>
     ''' Leaves ids at the highest sno read plus one; rows read with sno 1, 5, 2 give 6. On an empty
-    ''' table it is 1; on an error, it closes Connection and throws to Save, which then inserts nothing.
+    ''' table it is 1; an error is thrown to Save, which closes Connection and inserts nothing.
     ''' </summary>
     Sub LoadQuestionCount()
         Try
@@ -34,7 +34,6 @@ Public Class AddQuestionForm
             dr.Close()
             Connection.Close()
         Catch ex As Exception
-            Connection.Close()
             Throw
         End Try
 
