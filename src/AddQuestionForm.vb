@@ -58,7 +58,7 @@ Public Class AddQuestionForm
                     cmd.Parameters.Add("B", OdbcType.NVarChar).Value = OptionBTextBox.Text
                     cmd.Parameters.Add("c", OdbcType.NVarChar).Value = OptionCTextBox.Text
                     cmd.Parameters.Add("d", OdbcType.NVarChar).Value = OptionDTextBox.Text
-                    ' Answers are stored as 1 to 4 for A to D, the same codes lbl_TextChanged
+                    ' Answers are stored as 1 to 4 for A to D, the same codes AnswerLabel_TextChanged
                     ' reads back. OptionARadio starts checked, so one branch always adds ans.
                     If OptionARadio.Checked = True Then
                         cmd.Parameters.Add("ans", OdbcType.Numeric).Value = 1
@@ -132,7 +132,7 @@ Public Class AddQuestionForm
 
     End Sub
 
-    Private Sub btnprev_Click(sender As System.Object, e As System.EventArgs) Handles DeleteButton.Click
+    Private Sub DeleteButton_Click(sender As System.Object, e As System.EventArgs) Handles DeleteButton.Click
         Try
             TestConnection()
             Connection.Open()
@@ -163,12 +163,12 @@ Public Class AddQuestionForm
     End Sub
 
   
-    Private Sub lbl_Click(sender As System.Object, e As System.EventArgs) Handles AnswerLabel.Click
+    Private Sub AnswerLabel_Click(sender As System.Object, e As System.EventArgs) Handles AnswerLabel.Click
 
     End Sub
 
    
-    Private Sub lbl_TextChanged(sender As System.Object, e As System.EventArgs) Handles AnswerLabel.TextChanged
+    Private Sub AnswerLabel_TextChanged(sender As System.Object, e As System.EventArgs) Handles AnswerLabel.TextChanged
         ' The label text is converted to a number to compare; "0", its designer value, matches no
         ' branch and leaves the radios unchanged.
         If AnswerLabel.Text = 1 Then

@@ -100,7 +100,7 @@ Public Class ReadingQuizForm
 
         End Try
     End Sub
-    Private Sub btnprev_Click(sender As System.Object, e As System.EventArgs) Handles PrevButton.Click
+    Private Sub PrevButton_Click(sender As System.Object, e As System.EventArgs) Handles PrevButton.Click
         ' No lower bound is checked here. The timer disables Prev once id reaches 1.
         id = id - 1
         LoadAnswerMarks()
@@ -143,7 +143,7 @@ Public Class ReadingQuizForm
         End Try
     End Sub
 
-    Private Sub read_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub ReadingQuizForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         TestConnection()
         CountQuestions()
         LoadAnswerMarks()
