@@ -5,15 +5,16 @@ Imports System.Data.Odbc
 ''' whether Save inserts or updates.
 ''' </summary>
 Public Class AddQuestionForm
-    Dim ids As Integer
+    Dim nextSno As Integer
    
     Private Sub PictureBox2_Click(sender As System.Object, e As System.EventArgs) Handles PictureBox2.Click
         Me.Close()
         mdi.Show()
     End Sub
     ''' <summary>
-    ''' Leaves ids at the highest sno read plus one; rows read with sno 1, 5, 2 give 6. On an empty
-    ''' table it is 1; an error is thrown to Save, which closes Connection and inserts nothing.
+    ''' Leaves nextSno at the highest sno read plus one; rows read with sno 1, 5, 2 give 6. On an
+    ''' empty table it is 1; an error is thrown to Save, which closes Connection and inserts
+    ''' nothing.
     ''' </summary>
     Sub LoadQuestionCount()
         Try
@@ -23,11 +24,11 @@ Public Class AddQuestionForm
             cmd = New OdbcCommand("select * from tbl_que", Connection)
             Dim dr As OdbcDataReader
             dr = cmd.ExecuteReader()
-            ids = 1
+            nextSno = 1
             While dr.Read
-                If Val(dr("sno").ToString) >= ids Then
-                    ids = dr("sno").ToString
-                    ids = ids + 1
+                If Val(dr("sno").ToString) >= nextSno Then
+                    nextSno = dr("sno").ToString
+                    nextSno = nextSno + 1
                 End If
             End While
 
@@ -44,8 +45,8 @@ Public Class AddQuestionForm
 
             If btnnext.Text = "Save" Then
                 Try
-                    ' Must run before the insert so ids holds the new sno; it closes Connection
-                    ' itself, so the reopen below does not find it already open.
+                    ' Must run before the insert so nextSno holds the new sno; it closes
+                    ' Connection itself, so the reopen below does not find it already open.
                     LoadQuestionCount()
                     TestConnection()
                     Connection.Open()
@@ -69,7 +70,7 @@ Public Class AddQuestionForm
                     ElseIf OptionDRadio.Checked = True Then
                         cmd.Parameters.Add("ans", OdbcType.Numeric).Value = 4
                     End If
-                    cmd.Parameters.Add("sno", OdbcType.Numeric).Value = ids
+                    cmd.Parameters.Add("sno", OdbcType.Numeric).Value = nextSno
                     cmd.ExecuteNonQuery()
                     Connection.Close()
                     MsgBox("Successfully Added", MsgBoxStyle.Information)

@@ -1,7 +1,7 @@
 Imports System.Data.Odbc
 Public Class ReadingQuizForm
     Dim id As Integer = 1
-    Dim ids As Integer
+    Dim lastSno As Integer
     Sub LoadAnswerMarks()
         Try
             Connection.Open()
@@ -130,10 +130,10 @@ Public Class ReadingQuizForm
             cmd = New OdbcCommand("select * from tbl_que", Connection)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             While dr.Read
-                ' ids ends as the highest sno read, or stays 0 for an empty table. The timer
+                ' lastSno ends as the highest sno read, or stays 0 for an empty table. The timer
                 ' compares it with id to disable Next.
-                If Val(dr("sno").ToString) > ids Then
-                    ids = dr("sno").ToString
+                If Val(dr("sno").ToString) > lastSno Then
+                    lastSno = dr("sno").ToString
                 End If
             End While
             dr.Close()
@@ -233,9 +233,9 @@ Public Class ReadingQuizForm
             PrevButton.Enabled = True
         End If
 
-        ' Next is disabled only when id equals ids exactly, so an id past ids from the jump box
-        ' keeps Next enabled.
-        If ids = id Then
+        ' Next is disabled only when id equals lastSno exactly, so an id past lastSno from the jump
+        ' box keeps Next enabled.
+        If lastSno = id Then
             btnnext.Enabled = False
         Else
             btnnext.Enabled = True
