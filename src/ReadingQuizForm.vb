@@ -8,9 +8,7 @@ Public Class ReadingQuizForm
             cmd = New OdbcCommand("select * from tbl_que where sno=" & id & "", Connection)
             Dim dr As OdbcDataReader = cmd.ExecuteReader
             If dr.Read Then
-                Dim str As String = dr("ans").ToString
-                Dim i As Integer = Val(str)
-                Dim ans As Integer = Val(i) + 0
+                Dim ans As Integer = Val(dr("ans").ToString)
                 ' Val reads only leading digits and gives 0 when there are none, so a blank or
                 ' non-numeric ans reaches the last Else branch. For example, "3x" gives 3 and
                 ' selects option C.

@@ -31,7 +31,7 @@ Public Class roundf
             End While
             ' With no earlier rounds, this gives 1. If anything above throws, the error is
             ' shown and TextBox2 stays empty, which the round insert later reads.
-            TextBox2.Text = lastRound + Val(1)
+            TextBox2.Text = lastRound + 1
             dr.Close()
             Connection.Close()
         Catch ex As Exception

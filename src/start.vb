@@ -50,16 +50,16 @@ Public Class start
         Try
             ' The countdown shows 59:60 at start. When the seconds reach 0 they reset to 60 and
             ' the minute drops, so the seconds display runs 60 down to 1 and never shows 0.
-            lblsecond.Text = Val(lblsecond.Text) - Val(1)
+            lblsecond.Text = Val(lblsecond.Text) - 1
             If lblsecond.Text = 0 Then
-                lblminit.Text = Val(lblminit.Text) - Val(1)
+                lblminit.Text = Val(lblminit.Text) - 1
                 lblsecond.Text = 60
             End If
             ' The hidden elapsed clock counts seconds 0 to 59, then carries into minutes. Its text
             ' is what Submit stores as the time taken.
-            lblsecond1.Text = Val(lblsecond1.Text) + Val(1)
+            lblsecond1.Text = Val(lblsecond1.Text) + 1
             If lblsecond1.Text = 60 Then
-                lblminit1.Text = Val(lblminit1.Text) + Val(1)
+                lblminit1.Text = Val(lblminit1.Text) + 1
                 lblsecond1.Text = 0
             End If
 
@@ -111,29 +111,23 @@ Public Class start
             Dim dr As OdbcDataReader
             dr = cmd.ExecuteReader
             If dr.Read Then
-                Dim given As String
-
-                given = dr("given").ToString
-
-                Dim given1, v2 As Integer
-                given1 = Val(given)
-                v2 = Val(given1) + 0
-                If v2 = 1 Then
+                Dim given As Integer = Val(dr("given").ToString)
+                If given = 1 Then
                     OptionA.Checked = True
                     OptionB.Checked = False
                     OptionC.Checked = False
                     OptionD.Checked = False
-                ElseIf v2 = 2 Then
+                ElseIf given = 2 Then
                     OptionB.Checked = True
                     OptionA.Checked = False
                     OptionC.Checked = False
                     OptionD.Checked = False
-                ElseIf v2 = 3 Then
+                ElseIf given = 3 Then
                     OptionC.Checked = True
                     OptionA.Checked = False
                     OptionB.Checked = False
                     OptionD.Checked = False
-                ElseIf v2 = 4 Then
+                ElseIf given = 4 Then
                     OptionD.Checked = True
                     OptionA.Checked = False
                     OptionB.Checked = False
@@ -324,8 +318,7 @@ Public Class start
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         ' Only starts Timer2. The copy runs on its first tick, so the confirmation box is already
         ' closed when the work begins.
-        Dim inner As String = MsgBox("Do You Want To Submit", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
-        If inner = vbYes Then
+        If MsgBox("Do You Want To Submit", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = vbYes Then
             ProgressBar1.Show()
             Timer2.Enabled = True
         End If
@@ -355,9 +348,9 @@ Public Class start
                     ans = dr("ans").ToString
                     skip = dr("skip").ToString
                     given = dr("given").ToString
-                    Dim giv As Integer = Val(given)
-                    Dim sipp As Integer = Val(skip)
-                    Dim a As Integer = Val(ans)
+                    Dim givenNumber As Integer = Val(given)
+                    Dim skipNumber As Integer = Val(skip)
+                    Dim ansNumber As Integer = Val(ans)
                     Try
                         Connection.Close()
                         Connection.Open()
@@ -367,17 +360,17 @@ Public Class start
                         cmd.Parameters.Add("B", OdbcType.NVarChar).Value = B1
                         cmd.Parameters.Add("C", OdbcType.NVarChar).Value = c1
                         cmd.Parameters.Add("D", OdbcType.NVarChar).Value = d1
-                        cmd.Parameters.Add("ans", OdbcType.Numeric).Value = a
+                        cmd.Parameters.Add("ans", OdbcType.Numeric).Value = ansNumber
                         ' tbl_submit.sno takes h, not n. h counts only inserted rows, so the two
                         ' match only when every tbl_demo row 1 to 50 is found.
                         cmd.Parameters.Add("sno", OdbcType.Numeric).Value = h
-                        cmd.Parameters.Add("skip", OdbcType.Numeric).Value = sipp
-                        cmd.Parameters.Add("given", OdbcType.Numeric).Value = giv
+                        cmd.Parameters.Add("skip", OdbcType.Numeric).Value = skipNumber
+                        cmd.Parameters.Add("given", OdbcType.Numeric).Value = givenNumber
                         cmd.Parameters.Add("roundid", OdbcType.Numeric).Value = rndid.Text
                         cmd.Parameters.Add("userid", OdbcType.Numeric).Value = mdi.lblid.Text
                         cmd.Parameters.Add("c_date", OdbcType.Date).Value = Now.Date
                         ' Elapsed time as text, for example "12 Minutes & 5 Seconds".
-                        cmd.Parameters.Add("c_time", OdbcType.NVarChar).Value = lblminit1.Text & " " & "Minutes" & " " & "&" & " " & lblsecond1.Text & " " & "Seconds"
+                        cmd.Parameters.Add("c_time", OdbcType.NVarChar).Value = lblminit1.Text & " Minutes & " & lblsecond1.Text & " Seconds"
                         h = h + 1
                         cmd.ExecuteNonQuery()
                         Connection.Close()
@@ -432,9 +425,9 @@ Public Class start
                     ans = dr("ans").ToString
                     skip = dr("skip").ToString
                     given = dr("given").ToString
-                    Dim giv As Integer = Val(given)
-                    Dim sipp As Integer = Val(skip)
-                    Dim a As Integer = Val(ans)
+                    Dim givenNumber As Integer = Val(given)
+                    Dim skipNumber As Integer = Val(skip)
+                    Dim ansNumber As Integer = Val(ans)
                     Try
                         Connection.Close()
                         Connection.Open()
@@ -444,10 +437,10 @@ Public Class start
                         cmd.Parameters.Add("B", OdbcType.NVarChar).Value = B1
                         cmd.Parameters.Add("C", OdbcType.NVarChar).Value = c1
                         cmd.Parameters.Add("D", OdbcType.NVarChar).Value = d1
-                        cmd.Parameters.Add("ans", OdbcType.Numeric).Value = a
+                        cmd.Parameters.Add("ans", OdbcType.Numeric).Value = ansNumber
                         cmd.Parameters.Add("sno", OdbcType.Numeric).Value = h
-                        cmd.Parameters.Add("skip", OdbcType.Numeric).Value = sipp
-                        cmd.Parameters.Add("given", OdbcType.Numeric).Value = giv
+                        cmd.Parameters.Add("skip", OdbcType.Numeric).Value = skipNumber
+                        cmd.Parameters.Add("given", OdbcType.Numeric).Value = givenNumber
                         cmd.Parameters.Add("roundid", OdbcType.Numeric).Value = rndid.Text
                         cmd.Parameters.Add("userid", OdbcType.Numeric).Value = mdi.lblid.Text
                         cmd.Parameters.Add("c_date", OdbcType.Date).Value = Now.Date
