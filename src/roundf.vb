@@ -45,9 +45,6 @@ Public Class roundf
         Close()
         mdi.Show()
     End Sub
-    Sub Placeholder()
-
-    End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TextBox1.Text <> "" Then
             ProgressBar1.Show()
