@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 5: login, the trial dialog and both registrations.</summary>
+''' <summary>Login, the trial dialog and both registrations.</summary>
 Public Class LoginTests
     Sub New()
         Db.Reset()
@@ -78,7 +78,7 @@ Public Class LoginTests
     End Sub
 End Class
 
-''' <summary>Job 5: registration by serial.</summary>
+''' <summary>Registration by serial.</summary>
 Public Class RegistrationTests
     Sub New()
         Db.Reset()

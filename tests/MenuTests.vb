@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 and 15: the menu opens each screen and each close icon comes back to it.</summary>
+''' <summary>The menu opens each screen and each close icon comes back to it.</summary>
 Public Class MenuTests
     Sub New()
         Db.Reset()

@@ -1,4 +1,4 @@
-''' <summary>Jobs 6 to 9: the question bank.</summary>
+''' <summary>The question bank.</summary>
 Public Class QuestionTests
     Sub New()
         Db.Reset()

@@ -1,4 +1,4 @@
-''' <summary>Job 10: reading the bank with the right answers marked.</summary>
+''' <summary>Reading the bank with the right answers marked.</summary>
 Public Class ReadingTests
     Sub New()
         Db.Reset()

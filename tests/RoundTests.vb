@@ -1,4 +1,4 @@
-''' <summary>Jobs 11 to 14: a round is started, taken, submitted and timed out.</summary>
+''' <summary>A round is started, taken, submitted and timed out.</summary>
 Public Class RoundTests
     Sub New()
         Db.Reset()
